@@ -1,0 +1,85 @@
+Public Class Frm_Timers
+
+#Region "自定义事件"
+    Private Sub Frm_StartStop_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Closing writes the values back to the shared table.
+        WriteValue()
+    End Sub
+
+    Private Sub Frm_StartStop_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        If LanguageSoft <> Language.简体中文 Then
+        End If
+        '设置窗体与控件的相应文本信息
+        Linguister()
+        ReadValue()
+    End Sub
+
+    Private Sub ReadValue()
+        Try
+            ' On an error, earlier entries stay loaded and later ones keep their old values.
+            EditConfig_1.CValue = IndataConfig(4)
+            EditConfig_2.CValue = IndataConfig(7)
+            EditConfig_3.CValue = IndataConfig(9)
+            EditConfig_4.CValue = IndataConfig(10)
+            EditConfig_5.CValue = IndataConfig(11)
+            EditConfig_6.CValue = IndataConfig(12)
+            EditConfig_7.CValue = IndataConfig(13)
+
+            ' The stop delay is stored at index 5, beside the start delay at 4. WriteValue must
+            ' keep the same index for each control.
+            EditConfig_8.CValue = IndataConfig(5)
+            EditConfig_9.CValue = IndataConfig(14)
+            EditConfig_10.CValue = IndataConfig(15)
+            EditConfig_11.CValue = IndataConfig(16)
+            EditConfig_12.CValue = IndataConfig(17)
+
+        Catch ex As Exception
+            MsgBox(Me.Text & " - " & "ReadValue() Error!", MsgBoxStyle.Information, "提示")
+        End Try
+    End Sub
+
+    Private Sub WriteValue()
+        Try
+            IndataConfig(4) = EditConfig_1.CValue
+            IndataConfig(7) = EditConfig_2.CValue
+            IndataConfig(9) = EditConfig_3.CValue
+            IndataConfig(10) = EditConfig_4.CValue
+            IndataConfig(11) = EditConfig_5.CValue
+            IndataConfig(12) = EditConfig_6.CValue
+            IndataConfig(13) = EditConfig_7.CValue
+
+            IndataConfig(5) = EditConfig_8.CValue
+            IndataConfig(14) = EditConfig_9.CValue
+            IndataConfig(15) = EditConfig_10.CValue
+            IndataConfig(16) = EditConfig_11.CValue
+            IndataConfig(17) = EditConfig_12.CValue
+
+        Catch ex As Exception
+            MsgBox(Me.Text & " - " & "WriteValue() Error!", MsgBoxStyle.Information, "提示")
+        End Try
+    End Sub
+
+    Private Sub Linguister()
+        If LanguageSoft <> Language.简体中文 Then
+        End If
+    End Sub
+
+    Private Sub Frm_StartStop_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Me.Visible Then
+
+        Else
+            ' On becoming visible, ReadValueFlag sets the direction: when set, the controls reload
+            ' from IndataConfig; when clear, the shown values overwrite it. Hiding does nothing.
+            If ReadValueFlag Then
+                ReadValue()
+            Else
+                WriteValue()
+            End If
+        End If
+    End Sub
+
+
+#End Region
+
+
+End Class

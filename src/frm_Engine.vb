@@ -1,0 +1,127 @@
+Public Class Frm_Engine
+
+    Private Sub Frm_Engine_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        WriteValue()
+    End Sub
+
+    Private Sub ReadValue()
+        Try
+            ' A stored value outside the control's Minimum–Maximum throws, and the catch then
+            ' skips every later field.
+            NumericUpDown1.Value = IndataConfig(18)
+
+            NumericUpDown2.Value = IndataConfig(6)
+
+            ' The stored flag is inverted: 0 means fuel output on (box checked), any other value
+            ' means off.
+            CheckBox3.Checked = IIf(IndataConfig(30) <> 0, False, True)
+
+            ' 0 is speed only, 1 is frequency only, 2 is both; any other value leaves both boxes
+            ' as they were.
+            Select Case IndataConfig(27)
+                Case 0
+                    CheckBox1.Checked = True
+                    CheckBox2.Checked = False
+                Case 1
+                    CheckBox1.Checked = False
+                    CheckBox2.Checked = True
+                Case 2
+                    CheckBox1.Checked = True
+                    CheckBox2.Checked = True
+            End Select
+
+            EditConfig_1.CValue = IndataConfig(28)
+
+            EditConfig_2.CValue = IndataConfig(29)
+
+            EditConfig_3.CValue = IndataConfig(19)
+
+            EditConfig_4.CValue = IndataConfig(21)
+
+        Catch ex As Exception
+            MsgBox(Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
+        End Try
+
+    End Sub
+
+    Private Sub WriteValue()
+        Try
+
+            IndataConfig(18) = Convert.ToUInt16(NumericUpDown1.Value)
+
+            IndataConfig(6) = Convert.ToUInt16(NumericUpDown2.Value)
+
+            IndataConfig(30) = IIf(CheckBox3.Checked, 0, 1)
+
+            ' With neither box checked, IndataConfig(27) keeps its old value.
+            If CheckBox1.Checked = True And CheckBox2.Checked = False Then
+                IndataConfig(27) = 0
+            ElseIf CheckBox1.Checked = False And CheckBox2.Checked = True Then
+                IndataConfig(27) = 1
+            ElseIf CheckBox1.Checked = True And CheckBox2.Checked = True Then
+                IndataConfig(27) = 2
+            End If
+
+            IndataConfig(28) = CUShort(EditConfig_1.CValue)
+
+            IndataConfig(29) = CUShort(EditConfig_2.CValue)
+
+            IndataConfig(19) = CUShort(EditConfig_3.CValue)
+
+            IndataConfig(21) = CUShort(EditConfig_4.CValue)
+
+        Catch ex As Exception
+            MsgBox(Text & " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
+        End Try
+
+    End Sub
+
+    Private Sub Linguister()
+
+        If LanguageSoft = Language.简体中文 Then
+            GroupBox1.Text = "发动机选项"
+            Label2.Text = "发动机齿数"
+        Else
+            GroupBox1.Text = "Engine Option"
+            Label2.Text = "Flywheel Teeth"
+        End If
+
+    End Sub
+
+    Private Sub Frm_Engine_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Call Linguister()
+        Call ReadValue()
+    End Sub
+
+    ''' <summary>
+    ''' On showing, ReadValueFlag picks the direction: reload the controls from the table, or save
+    ''' them into it.
+    ''' </summary>
+    Private Sub Frm_Engine_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        If Me.Visible = True Then
+            If ReadValueFlag = True Then
+                Call ReadValue()
+            Else
+                Call WriteValue()
+            End If
+        End If
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        ' At least one start condition must stay checked; unchecking the last one re-checks it,
+        ' which raises this event again.
+        If CheckBox1.Checked = False And CheckBox2.Checked = False Then
+            CheckBox1.Checked = True
+        End If
+        EditConfig_1.Enabled = CheckBox1.Checked
+    End Sub
+
+
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
+        If CheckBox1.Checked = False And CheckBox2.Checked = False Then
+            CheckBox2.Checked = True
+        End If
+        EditConfig_2.Enabled = CheckBox2.Checked
+    End Sub
+
+End Class
