@@ -15,6 +15,21 @@ Module Enums
 
     Public Const Addr_CompanyJZ As UInteger = 1133
 
+    '遥控命令：1 开机，2 停机，3 报警复位，4 手动，5 自动
+    Public Const Addr_RemoteControl As UInteger = 1150
+
+    '历史记录：条数，之后每条 4 个寄存器；写 0 清除
+    Public Const Addr_EventLog As UInteger = 2000
+
+    '显示文字：每个字为字库表中的序号，每条以 &HFFFF 结束
+    Public Const Addr_LangString As UInteger = 26000
+
+    '写 1 擦除字库表与字模
+    Public Const Addr_ClrFlash As UInteger = 29999
+
+    '字模：每字 16 个寄存器
+    Public Const Addr_FlashZK As UInteger = 30000
+
     '整定参数的地址分配
     Public Enum BigConfig
         Config_Module '起始地址1100

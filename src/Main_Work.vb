@@ -186,6 +186,7 @@ Module Main_Work
                     ComCmd.ClrEventLog = False
                 Case 9
                     If ComCmd.RemoteControl = 0 Then Exit Sub
+                    Call ReadWriteData(0, 6, Addr_RemoteControl, ComCmd.RemoteControl, 0)
                     RemoteContorlFlag = 1
                     ComCmd.RemoteControl = 0
                 Case 10
@@ -365,6 +366,10 @@ Module Main_Work
     Public Function ReadMonitorConfig(ByRef Data1() As UShort) As Boolean
         Dim bEnd As Boolean = False
 
+        For Each Item As Config_Module In {Config_Module.启动次数, Config_Module.起动成功条件}
+            If Not ReadWriteData(ModAddr, 3, Addr_Module + Item, 1, 0) Then Return False
+            Data1(Item) = InData(0)
+        Next
         Return True
     End Function
 
