@@ -5,22 +5,6 @@ Module Comm
     Private Const TimeOutMs As Integer = 500
 
     ''' <summary>
-    ''' (Re)opens COM. When it can't be opened, one message is shown and Com_Err is set, so that
-    ''' step 1 waits until the user connects again.
-    ''' </summary>
-    Public Function OpenCom() As Boolean
-        Try
-            If COM.IsOpen Then COM.Close()
-            COM.Open()
-            Return True
-        Catch ex As Exception
-            Com_Err = True
-            Call UI_MsgboxShow(Info(info_Text.串口打开失败) & ": " & COM.PortName)
-            Return False
-        End Try
-    End Function
-
-    ''' <summary>
     ''' Function 3 reads Value registers from Reg into InData (more than 125 go as several frames);
     ''' function 6 writes Value to Reg and expects its echo. Retries is the number of further
     ''' attempts. False on a timeout, a bad CRC, an exception reply or a closed port.

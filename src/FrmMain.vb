@@ -8,7 +8,7 @@ Public Class FrmMain
         AddHandler Ev_ProgressBarShow, AddressOf UI_ProgressBarShow
         AddHandler Ev_Set_fr_From, AddressOf UI_Set_fr_From
         _Button = BtnCancel
-        _Label2 = Label2
+        Main_Work._Label2 = Label2
         Call Works()
 
         CmbPort.Items.AddRange(IO.Ports.SerialPort.GetPortNames())

@@ -363,6 +363,22 @@ Module Main_Work
         Return True
     End Function
 
+    ''' <summary>
+    ''' (Re)opens COM. When it can't be opened, one message is shown and Com_Err is set, so that
+    ''' step 1 waits until the user connects again.
+    ''' </summary>
+    Public Function OpenCom() As Boolean
+        Try
+            If COM.IsOpen Then COM.Close()
+            COM.Open()
+            Return True
+        Catch ex As Exception
+            Com_Err = True
+            RaiseEvent Ev_MsgboxShow(Info(info_Text.串口打开失败) & ": " & COM.PortName)
+            Return False
+        End Try
+    End Function
+
     Public Function ReadMonitorConfig(ByRef Data1() As UShort) As Boolean
         Dim bEnd As Boolean = False
 
