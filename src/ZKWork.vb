@@ -51,9 +51,9 @@ Module ZKWork
     ''' </summary>
     Public Sub WriteFlashZK()
         For i = ZK.ZK_Num_FixedHZ To ZK.ZK_Num_CountHZ - 1
-            Using Glyph As New Bitmap(16, 16), G As Graphics = Graphics.FromImage(Glyph), F As New Font("宋体", 12, GraphicsUnit.Pixel)
+            Using Glyph As New Bitmap(16, 16), G As Graphics = Graphics.FromImage(Glyph), F As New Font("宋体", 15, GraphicsUnit.Pixel)
                 G.Clear(Color.White)
-                G.DrawString(Mid$(ZK.StrWord, i + 1, 1), F, Brushes.Black, -1, 1)
+                G.DrawString(Mid$(ZK.StrWord, i + 1, 1), F, Brushes.Black, 0, -3)
                 For Row = 0 To 15
                     Dim Dots As Integer = 0
                     For Col = 0 To 15
