@@ -44,6 +44,7 @@ Partial Class Frm_EventLog
         '
         Me.ListBox1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ListBox1.Font = New System.Drawing.Font("宋体", 10.5!)
+        Me.ListBox1.IntegralHeight = False
         Me.ListBox1.ForeColor = System.Drawing.Color.Black
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.TabIndex = 0

@@ -96,6 +96,41 @@ Public Class ConfigurationTests
     End Sub
 
     <Fact>
+    Public Sub AFailedRegisterIsWrittenAgainOnRetry()
+        OnUi(Sub()
+                 IndataConfig(Config_Module.发电过压阈值) = 280
+                 IndataConfig(Config_Module.发电欠压阈值) = 190
+                 CancelFlag = 1
+                 Assert.True(ReadModConfig(ModConfig, True))
+                 StopController()
+                 ' Frm_Rewrite is answered 重试 once the controller is back.
+                 Dim Rewrite As Frm_Rewrite = Global.MGC100.My.MyProject.Forms.Frm_Rewrite
+                 Dim Clock As New Timer With {.Interval = 50}
+                 AddHandler Clock.Tick, Sub()
+                                            If Not Rewrite.Visible Then Return
+                                            Clock.Stop()
+                                            StartController()
+                                            Rewrite.BtnRetry.PerformClick()
+                                        End Sub
+                 Clock.Start()
+                 Assert.True(WriteConfig())
+                 Assert.Equal({280US, 190US}, Registers(Addr_Module + Config_Module.发电过压阈值, 2))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CancelStopsTheWrite()
+        OnUi(Sub()
+                 IndataConfig(Config_Module.发电过压阈值) = 280
+                 CancelFlag = 1
+                 Assert.True(ReadModConfig(ModConfig, True))
+                 Main.BtnCancel.PerformClick()
+                 Assert.True(WriteConfig())
+                 Assert.Equal(270, CInt(Registers(Addr_Module + Config_Module.发电过压阈值, 1)(0)))
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub WriteAddsTheMissingCharactersOnceWithGlyphsTableAndTexts()
         OnUi(Sub()
                  ReadEditAndWrite(280, UserPassWord)
