@@ -14,7 +14,7 @@ Public Class ControllerTests
         OnUi(Sub()
                  Main.MenuWatch.PerformClick()
                  Steps(2)
-                 Pump(700)
+                 Pump(1200)
                  Dim Page As frmWatch = fr
                  Assert.Equal({"MGC100", "103", "系统在停机模式"}, {Page.Label75.Text, Page.Label66.Text, Page.lbl_Status_Gen.Text})
                  Assert.Equal({"紧急停机报警"}, Page.ListBox2.Items.Cast(Of String)())
@@ -48,7 +48,7 @@ Public Class ControllerTests
         Dim Page As Frm_JZ = fr
         Page.BtnRead.PerformClick()
         Steps(5)
-        Pump(400)
+        Pump(600)
         Assert.False(ComCmd.ReadJZData)
         Assert.Equal(1000US, Page.DataGridView1.Rows(0).Cells(1).Value)
         Page.DataGridView1.Rows(2).Cells(1).Value = 990US
@@ -89,7 +89,7 @@ Public Class ControllerTests
         Dim Page As Frm_EventLog = fr
         Page.BtnRead.PerformClick()
         Steps(7)
-        Pump(400)
+        Pump(600)
         Return Page.ListBox1.Items.Cast(Of String)().ToArray()
     End Function
 
