@@ -6,14 +6,14 @@ Module Comm
 
     ''' <summary>
     ''' Function 3 reads Value registers from Reg into InData (more than 125 go as several frames);
-    ''' function 6 writes Value to Reg and expects its echo. Retries is the number of further
-    ''' attempts. False on a timeout, a bad CRC, an exception reply or a closed port.
+    ''' function 6 writes Value to Reg and expects its echo. Every caller passes 0 as Reserved.
+    ''' False on a timeout, a bad CRC, an exception reply or a closed port.
     ''' </summary>
-    Public Function ReadWriteData(ByVal Addr As Byte, ByVal Func As Byte, ByVal Reg As Integer, ByVal Value As Integer, ByVal Retries As Integer) As Boolean
+    Public Function ReadWriteData(ByVal Addr As Byte, ByVal Func As Byte, ByVal Reg As Integer, ByVal Value As Integer, ByVal Reserved As Integer) As Boolean
         If Func = 3 And Value > 125 Then
             Dim All(Value - 1) As UShort
             For i = 0 To Value - 1 Step 125
-                If Not ReadWriteData(Addr, 3, Reg + i, Math.Min(125, Value - i), Retries) Then Return False
+                If Not ReadWriteData(Addr, 3, Reg + i, Math.Min(125, Value - i), Reserved) Then Return False
                 InData.CopyTo(All, i)
             Next
             InData = All
@@ -26,34 +26,32 @@ Module Comm
         Frame(7) = Crc >> 8
         Dim Reply(If(Func = 3, 4 + 2 * Value, 7)) As Byte
 
-        For Attempt = 0 To Retries
-            Dim n As Integer = 0
-            Try
-                COM.DiscardInBuffer()
-                COM.Write(Frame, 0, Frame.Length)
-                Dim Watch As Stopwatch = Stopwatch.StartNew()
-                ' An exception reply (function + &H80) ends the wait early.
-                Do While n < Reply.Length And Watch.ElapsedMilliseconds < TimeOutMs And Not (n >= 2 AndAlso Reply(1) <> Func)
-                    If COM.BytesToRead > 0 Then
-                        n += COM.Read(Reply, n, Math.Min(COM.BytesToRead, Reply.Length - n))
-                    Else
-                        Application.DoEvents()
-                        Threading.Thread.Sleep(1)
-                    End If
-                Loop
-            Catch ex As Exception
-                Return False
-            End Try
+        Dim n As Integer = 0
+        Try
+            COM.DiscardInBuffer()
+            COM.Write(Frame, 0, Frame.Length)
+            Dim Watch As Stopwatch = Stopwatch.StartNew()
+            ' An exception reply (function + &H80) ends the wait early.
+            Do While n < Reply.Length And Watch.ElapsedMilliseconds < TimeOutMs And Not (n >= 2 AndAlso Reply(1) <> Func)
+                If COM.BytesToRead > 0 Then
+                    n += COM.Read(Reply, n, Math.Min(COM.BytesToRead, Reply.Length - n))
+                Else
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(1)
+                End If
+            Loop
+        Catch ex As Exception
+            Return False
+        End Try
 
-            If n = Reply.Length AndAlso Reply(0) = Addr AndAlso Reply(1) = Func AndAlso Crc16(Reply, n) = 0 Then
-                If Func = 6 Then Return Reply.SequenceEqual(Frame)
-                ReDim InData(Value - 1)
-                For i = 0 To Value - 1
-                    InData(i) = CUShort(Reply(3 + 2 * i)) << 8 Or Reply(4 + 2 * i)
-                Next
-                Return True
-            End If
-        Next
+        If n = Reply.Length AndAlso Reply(0) = Addr AndAlso Reply(1) = Func AndAlso Crc16(Reply, n) = 0 Then
+            If Func = 6 Then Return Reply.SequenceEqual(Frame)
+            ReDim InData(Value - 1)
+            For i = 0 To Value - 1
+                InData(i) = CUShort(Reply(3 + 2 * i)) << 8 Or Reply(4 + 2 * i)
+            Next
+            Return True
+        End If
         Return False
     End Function
 
