@@ -23,8 +23,8 @@ Public Class Frm_Engine
                     CheckBox1.Checked = True
                     CheckBox2.Checked = False
                 Case 1
-                    CheckBox1.Checked = False
                     CheckBox2.Checked = True
+                    CheckBox1.Checked = False
                 Case 2
                     CheckBox1.Checked = True
                     CheckBox2.Checked = True

@@ -46,14 +46,20 @@ Public Class ConfigurationTests
     <Fact>
     Public Sub ReadShowsTheControllersValuesOnThePages()
         OnUi(Sub()
+                 Main.MenuEngine.PerformClick()
+                 CType(fr, Frm_Engine).CheckBox1.Checked = True
+                 CType(fr, Frm_Engine).CheckBox2.Checked = False
                  Main.MenuRead.PerformClick()
                  Steps(3)
                  Assert.Equal({Info(info_Text.读取配置完成)}, Messages)
+                 Assert.Equal(120D, CType(fr, Frm_Engine).NumericUpDown1.Value)
+                 ' The stand-in's start condition is 1, frequency only.
+                 Assert.False(CType(fr, Frm_Engine).CheckBox1.Checked)
+                 Assert.True(CType(fr, Frm_Engine).CheckBox2.Checked)
+                 Main.MenuGen.PerformClick()
                  Assert.Equal(270L, CType(fr, Frm_Gen).EditConfig_1.CValue)
                  Main.MenuTimers.PerformClick()
                  Assert.Equal(10L, CType(fr, Frm_Timers).EditConfig_3.CValue)
-                 Main.MenuEngine.PerformClick()
-                 Assert.Equal(120D, CType(fr, Frm_Engine).NumericUpDown1.Value)
              End Sub)
     End Sub
 
