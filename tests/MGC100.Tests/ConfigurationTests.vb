@@ -111,14 +111,10 @@ Public Class ConfigurationTests
                  StopController()
                  ' Frm_Rewrite is answered 重试 once the controller is back.
                  Dim Rewrite As Frm_Rewrite = Global.MGC100.My.MyProject.Forms.Frm_Rewrite
-                 Dim Clock As New Timer With {.Interval = 50}
-                 AddHandler Clock.Tick, Sub()
-                                            If Not Rewrite.Visible Then Return
-                                            Clock.Stop()
-                                            StartController()
-                                            Rewrite.BtnRetry.PerformClick()
-                                        End Sub
-                 Clock.Start()
+                 WhenShown(Rewrite, Sub()
+                                        StartController()
+                                        Rewrite.BtnRetry.PerformClick()
+                                    End Sub)
                  Assert.True(WriteConfig())
                  Assert.Equal({280US, 190US}, Registers(Addr_Module + Config_Module.发电过压阈值, 2))
              End Sub)

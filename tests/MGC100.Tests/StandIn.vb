@@ -110,18 +110,27 @@ Public MustInherit Class StandIn
     End Sub
 
     ''' <summary>
+    ''' Runs Action once, as soon as Window is shown.
+    ''' </summary>
+    Protected Shared Sub WhenShown(ByVal Window As Form, ByVal Action As Action)
+        Dim Clock As New Timer With {.Interval = 50}
+        AddHandler Clock.Tick, Sub()
+                                   If Not Window.Visible Then Return
+                                   Clock.Stop()
+                                   Action()
+                               End Sub
+        Clock.Start()
+    End Sub
+
+    ''' <summary>
     ''' Answers the next password box with Text: 确定, then 取消 if the box stays open.
     ''' </summary>
     Protected Shared Sub Answer(ByVal Text As String)
-        Dim Clock As New Timer With {.Interval = 50}
-        AddHandler Clock.Tick, Sub()
-                                   If Not Password.Visible Then Return
-                                   Clock.Stop()
-                                   Password.TextBox1.Text = Text
-                                   Password.BtnOK.PerformClick()
-                                   If Password.Visible Then Password.BtnCancel.PerformClick()
-                               End Sub
-        Clock.Start()
+        WhenShown(Password, Sub()
+                                Password.TextBox1.Text = Text
+                                Password.BtnOK.PerformClick()
+                                If Password.Visible Then Password.BtnCancel.PerformClick()
+                            End Sub)
     End Sub
 
     ''' <summary>
