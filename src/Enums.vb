@@ -124,8 +124,7 @@ Module Enums
 
 
     ''' <summary>
-    ''' Member order is the offset from Addr_Monitor. Main_Cycle reads a literal count of 14, which
-    ''' must match 总数.
+    ''' Member order is the offset from Addr_Monitor.
     ''' </summary>
     Public Enum Monitor
         发电Ua

@@ -51,15 +51,14 @@ Module Main_Work
                     MonitorModName = ContrName(0)
                     ' With code 3 the argument after the address is a register count, and the
                     ' result lands in InData. With code 6 that argument is the value written.
-                    If Not ReadWriteData(ModAddr, 3, Addr_JianKong, 2, 0) Then
+                    If Not ReadWriteData(ModAddr, 3, Addr_JianKong, JianKong.总数, 0) Then
                         WorkNum = 0
                         Exit Sub
                     End If
                     '将数据读到BitData中
                     InData.CopyTo(BitData, 0)
 
-                    ' Here 2 and 14 are Addr_Monitor and Monitor.总数.
-                    If Not ReadWriteData(ModAddr, 3, 2, 14, 0) Then
+                    If Not ReadWriteData(ModAddr, 3, Addr_Monitor, Monitor.总数, 0) Then
                         WorkNum = 0
                         Exit Sub
                     End If
