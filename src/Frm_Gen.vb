@@ -25,37 +25,37 @@ Public Class Frm_Gen
 #Region "Function"
 
     ''' <summary>
-    ''' One failing assignment, such as slot 0 outside the supply-system list, jumps to the message
+    ''' One failing assignment, such as a supply system outside its list, jumps to the message
     ''' and leaves every later control unloaded.
     ''' </summary>
     Private Sub ReadValue()
         Try
-            ComboBox1.SelectedIndex = Define.IndataConfig(0)
-            ' Slot 26 selects an entry only if it matches one of those values.
-            ComboBox2.Text = Define.IndataConfig(26)
-            EditConfig_1.CValue = Define.IndataConfig(1)
-            EditConfig_2.CValue = Define.IndataConfig(2)
-            EditConfig_3.CValue = Define.IndataConfig(3)
-            EditConfig_4.CValue = Define.IndataConfig(24)
-            EditConfig_5.CValue = Define.IndataConfig(25)
-            ' Slots 22 and 23 go to controls 7 and 6; WriteValue keeps this mapping.
-            EditConfig_7.CValue = Define.IndataConfig(22)
-            EditConfig_6.CValue = Define.IndataConfig(23)
+            ComboBox1.SelectedIndex = Define.IndataConfig(Config_Module.交流制式)
+            ' The pole count selects an entry only if it matches one of those values.
+            ComboBox2.Text = Define.IndataConfig(Config_Module.发电机极数)
+            EditConfig_1.CValue = Define.IndataConfig(Config_Module.发电过压阈值)
+            EditConfig_2.CValue = Define.IndataConfig(Config_Module.发电欠压阈值)
+            EditConfig_3.CValue = Define.IndataConfig(Config_Module.发电异常延时)
+            EditConfig_4.CValue = Define.IndataConfig(Config_Module.发电过频阈值)
+            EditConfig_5.CValue = Define.IndataConfig(Config_Module.发电过频延时)
+            ' The under-frequency values go to controls 7 and 6; WriteValue keeps this mapping.
+            EditConfig_7.CValue = Define.IndataConfig(Config_Module.发电欠频阈值)
+            EditConfig_6.CValue = Define.IndataConfig(Config_Module.发电欠频延时)
         Catch ex As Exception
             MsgBox(Me.Text + " - ReadValue() Error!", vbInformation, "提示")
         End Try
     End Sub
     Private Sub WriteValue()
         Try
-            Define.IndataConfig(0) = ComboBox1.SelectedIndex
-            Define.IndataConfig(26) = ComboBox2.Text
-            Define.IndataConfig(1) = EditConfig_1.CValue
-            Define.IndataConfig(2) = EditConfig_2.CValue
-            Define.IndataConfig(3) = EditConfig_3.CValue
-            Define.IndataConfig(24) = EditConfig_4.CValue
-            Define.IndataConfig(25) = EditConfig_5.CValue
-            Define.IndataConfig(22) = EditConfig_7.CValue
-            Define.IndataConfig(23) = EditConfig_6.CValue
+            Define.IndataConfig(Config_Module.交流制式) = ComboBox1.SelectedIndex
+            Define.IndataConfig(Config_Module.发电机极数) = ComboBox2.Text
+            Define.IndataConfig(Config_Module.发电过压阈值) = EditConfig_1.CValue
+            Define.IndataConfig(Config_Module.发电欠压阈值) = EditConfig_2.CValue
+            Define.IndataConfig(Config_Module.发电异常延时) = EditConfig_3.CValue
+            Define.IndataConfig(Config_Module.发电过频阈值) = EditConfig_4.CValue
+            Define.IndataConfig(Config_Module.发电过频延时) = EditConfig_5.CValue
+            Define.IndataConfig(Config_Module.发电欠频阈值) = EditConfig_7.CValue
+            Define.IndataConfig(Config_Module.发电欠频延时) = EditConfig_6.CValue
         Catch ex As Exception
             MsgBox(Me.Text + " - WriteValue() Error!", vbInformation, "提示")
         End Try

@@ -17,21 +17,19 @@ Public Class Frm_Timers
     Private Sub ReadValue()
         Try
             ' On an error, earlier entries stay loaded and later ones keep their old values.
-            EditConfig_1.CValue = IndataConfig(4)
-            EditConfig_2.CValue = IndataConfig(7)
-            EditConfig_3.CValue = IndataConfig(9)
-            EditConfig_4.CValue = IndataConfig(10)
-            EditConfig_5.CValue = IndataConfig(11)
-            EditConfig_6.CValue = IndataConfig(12)
-            EditConfig_7.CValue = IndataConfig(13)
+            EditConfig_1.CValue = IndataConfig(Config_Module.开机延时)
+            EditConfig_2.CValue = IndataConfig(Config_Module.预热时间)
+            EditConfig_3.CValue = IndataConfig(Config_Module.起动时间)
+            EditConfig_4.CValue = IndataConfig(Config_Module.起动间隔时间)
+            EditConfig_5.CValue = IndataConfig(Config_Module.安全运行时间)
+            EditConfig_6.CValue = IndataConfig(Config_Module.开机怠速时间)
+            EditConfig_7.CValue = IndataConfig(Config_Module.高速暖机时间)
 
-            ' The stop delay is stored at index 5, beside the start delay at 4. WriteValue must
-            ' keep the same index for each control.
-            EditConfig_8.CValue = IndataConfig(5)
-            EditConfig_9.CValue = IndataConfig(14)
-            EditConfig_10.CValue = IndataConfig(15)
-            EditConfig_11.CValue = IndataConfig(16)
-            EditConfig_12.CValue = IndataConfig(17)
+            EditConfig_8.CValue = IndataConfig(Config_Module.停机延时)
+            EditConfig_9.CValue = IndataConfig(Config_Module.高速散热时间)
+            EditConfig_10.CValue = IndataConfig(Config_Module.停机怠速时间)
+            EditConfig_11.CValue = IndataConfig(Config_Module.得电停机时间)
+            EditConfig_12.CValue = IndataConfig(Config_Module.机组停稳时间)
 
         Catch ex As Exception
             MsgBox(Me.Text & " - " & "ReadValue() Error!", MsgBoxStyle.Information, "提示")
@@ -40,19 +38,19 @@ Public Class Frm_Timers
 
     Private Sub WriteValue()
         Try
-            IndataConfig(4) = EditConfig_1.CValue
-            IndataConfig(7) = EditConfig_2.CValue
-            IndataConfig(9) = EditConfig_3.CValue
-            IndataConfig(10) = EditConfig_4.CValue
-            IndataConfig(11) = EditConfig_5.CValue
-            IndataConfig(12) = EditConfig_6.CValue
-            IndataConfig(13) = EditConfig_7.CValue
+            IndataConfig(Config_Module.开机延时) = EditConfig_1.CValue
+            IndataConfig(Config_Module.预热时间) = EditConfig_2.CValue
+            IndataConfig(Config_Module.起动时间) = EditConfig_3.CValue
+            IndataConfig(Config_Module.起动间隔时间) = EditConfig_4.CValue
+            IndataConfig(Config_Module.安全运行时间) = EditConfig_5.CValue
+            IndataConfig(Config_Module.开机怠速时间) = EditConfig_6.CValue
+            IndataConfig(Config_Module.高速暖机时间) = EditConfig_7.CValue
 
-            IndataConfig(5) = EditConfig_8.CValue
-            IndataConfig(14) = EditConfig_9.CValue
-            IndataConfig(15) = EditConfig_10.CValue
-            IndataConfig(16) = EditConfig_11.CValue
-            IndataConfig(17) = EditConfig_12.CValue
+            IndataConfig(Config_Module.停机延时) = EditConfig_8.CValue
+            IndataConfig(Config_Module.高速散热时间) = EditConfig_9.CValue
+            IndataConfig(Config_Module.停机怠速时间) = EditConfig_10.CValue
+            IndataConfig(Config_Module.得电停机时间) = EditConfig_11.CValue
+            IndataConfig(Config_Module.机组停稳时间) = EditConfig_12.CValue
 
         Catch ex As Exception
             MsgBox(Me.Text & " - " & "WriteValue() Error!", MsgBoxStyle.Information, "提示")

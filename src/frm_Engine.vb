@@ -8,17 +8,17 @@ Public Class Frm_Engine
         Try
             ' A stored value outside the control's Minimum–Maximum throws, and the catch then
             ' skips every later field.
-            NumericUpDown1.Value = IndataConfig(18)
+            NumericUpDown1.Value = IndataConfig(Config_Module.发动机齿数)
 
-            NumericUpDown2.Value = IndataConfig(6)
+            NumericUpDown2.Value = IndataConfig(Config_Module.启动次数)
 
             ' The stored flag is inverted: 0 means fuel output on (box checked), any other value
             ' means off.
-            CheckBox3.Checked = IIf(IndataConfig(30) <> 0, False, True)
+            CheckBox3.Checked = IIf(IndataConfig(Config_Module.燃油输出选择) <> 0, False, True)
 
             ' 0 is speed only, 1 is frequency only, 2 is both; any other value leaves both boxes
             ' as they were.
-            Select Case IndataConfig(27)
+            Select Case IndataConfig(Config_Module.起动成功条件)
                 Case 0
                     CheckBox1.Checked = True
                     CheckBox2.Checked = False
@@ -30,13 +30,13 @@ Public Class Frm_Engine
                     CheckBox2.Checked = True
             End Select
 
-            EditConfig_1.CValue = IndataConfig(28)
+            EditConfig_1.CValue = IndataConfig(Config_Module.起动成功转速)
 
-            EditConfig_2.CValue = IndataConfig(29)
+            EditConfig_2.CValue = IndataConfig(Config_Module.起动成功频率)
 
-            EditConfig_3.CValue = IndataConfig(19)
+            EditConfig_3.CValue = IndataConfig(Config_Module.超速值)
 
-            EditConfig_4.CValue = IndataConfig(21)
+            EditConfig_4.CValue = IndataConfig(Config_Module.超速延时值)
 
         Catch ex As Exception
             MsgBox(Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
@@ -47,28 +47,28 @@ Public Class Frm_Engine
     Private Sub WriteValue()
         Try
 
-            IndataConfig(18) = Convert.ToUInt16(NumericUpDown1.Value)
+            IndataConfig(Config_Module.发动机齿数) = Convert.ToUInt16(NumericUpDown1.Value)
 
-            IndataConfig(6) = Convert.ToUInt16(NumericUpDown2.Value)
+            IndataConfig(Config_Module.启动次数) = Convert.ToUInt16(NumericUpDown2.Value)
 
-            IndataConfig(30) = IIf(CheckBox3.Checked, 0, 1)
+            IndataConfig(Config_Module.燃油输出选择) = IIf(CheckBox3.Checked, 0, 1)
 
-            ' With neither box checked, IndataConfig(27) keeps its old value.
+            ' With neither box checked, the start condition keeps its old value.
             If CheckBox1.Checked = True And CheckBox2.Checked = False Then
-                IndataConfig(27) = 0
+                IndataConfig(Config_Module.起动成功条件) = 0
             ElseIf CheckBox1.Checked = False And CheckBox2.Checked = True Then
-                IndataConfig(27) = 1
+                IndataConfig(Config_Module.起动成功条件) = 1
             ElseIf CheckBox1.Checked = True And CheckBox2.Checked = True Then
-                IndataConfig(27) = 2
+                IndataConfig(Config_Module.起动成功条件) = 2
             End If
 
-            IndataConfig(28) = CUShort(EditConfig_1.CValue)
+            IndataConfig(Config_Module.起动成功转速) = CUShort(EditConfig_1.CValue)
 
-            IndataConfig(29) = CUShort(EditConfig_2.CValue)
+            IndataConfig(Config_Module.起动成功频率) = CUShort(EditConfig_2.CValue)
 
-            IndataConfig(19) = CUShort(EditConfig_3.CValue)
+            IndataConfig(Config_Module.超速值) = CUShort(EditConfig_3.CValue)
 
-            IndataConfig(21) = CUShort(EditConfig_4.CValue)
+            IndataConfig(Config_Module.超速延时值) = CUShort(EditConfig_4.CValue)
 
         Catch ex As Exception
             MsgBox(Text & " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
