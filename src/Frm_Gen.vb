@@ -13,7 +13,6 @@ Public Class Frm_Gen
             ComboBox1.Items.AddRange(Parameter.ACSystem_E)
         End If
 
-        Dim i As Integer = 2
         ' Adds the eight even pole counts 2, 4, ... 16.
         For i = 2 To 16 Step 2
             ComboBox2.Items.Add(i)

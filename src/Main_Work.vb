@@ -340,8 +340,6 @@ Module Main_Work
 
     '读整定参数
     Public Function ReadModConfig(ByRef Data1() As UShort, Optional ByVal WriteConfigNow As Boolean = False) As Boolean
-        Dim bEnd As Boolean = False
-
         RaiseEvent Ev_ProgressBarShow(5)
 
         '如果读之前要立即写就把退出键隐藏
@@ -379,8 +377,6 @@ Module Main_Work
     End Function
 
     Public Function ReadMonitorConfig(ByRef Data1() As UShort) As Boolean
-        Dim bEnd As Boolean = False
-
         For Each Item As Config_Module In {Config_Module.启动次数, Config_Module.起动成功条件}
             If Not ReadWriteData(ModAddr, 3, Addr_Module + Item, 1, 0) Then Return False
             Data1(Item) = InData(0)
@@ -395,7 +391,6 @@ Module Main_Work
     Public Function WriteConfig() As Boolean
         Dim cnt As UShort
         Dim AddrVal As UShort
-        Dim bEnd As Boolean = False
 
         '在通讯保持状态中，就不能改读取的数据
         If Com_Hold Then

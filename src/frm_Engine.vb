@@ -47,9 +47,9 @@ Public Class Frm_Engine
     Private Sub WriteValue()
         Try
 
-            IndataConfig(Config_Module.发动机齿数) = Convert.ToUInt16(NumericUpDown1.Value)
+            IndataConfig(Config_Module.发动机齿数) = NumericUpDown1.Value
 
-            IndataConfig(Config_Module.启动次数) = Convert.ToUInt16(NumericUpDown2.Value)
+            IndataConfig(Config_Module.启动次数) = NumericUpDown2.Value
 
             IndataConfig(Config_Module.燃油输出选择) = IIf(CheckBox3.Checked, 0, 1)
 
@@ -62,13 +62,13 @@ Public Class Frm_Engine
                 IndataConfig(Config_Module.起动成功条件) = 2
             End If
 
-            IndataConfig(Config_Module.起动成功转速) = CUShort(EditConfig_1.CValue)
+            IndataConfig(Config_Module.起动成功转速) = EditConfig_1.CValue
 
-            IndataConfig(Config_Module.起动成功频率) = CUShort(EditConfig_2.CValue)
+            IndataConfig(Config_Module.起动成功频率) = EditConfig_2.CValue
 
-            IndataConfig(Config_Module.超速值) = CUShort(EditConfig_3.CValue)
+            IndataConfig(Config_Module.超速值) = EditConfig_3.CValue
 
-            IndataConfig(Config_Module.超速延时值) = CUShort(EditConfig_4.CValue)
+            IndataConfig(Config_Module.超速延时值) = EditConfig_4.CValue
 
         Catch ex As Exception
             MsgBox(Text & " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
