@@ -1,12 +1,12 @@
 Public Class Frm_Timers
 
 #Region "自定义事件"
-    Private Sub Frm_StartStop_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Timers_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Closing writes the values back to the shared table.
         WriteValue()
     End Sub
 
-    Private Sub Frm_StartStop_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Frm_Timers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         If LanguageSoft <> Language.简体中文 Then
         End If
         '设置窗体与控件的相应文本信息
@@ -62,7 +62,7 @@ Public Class Frm_Timers
         End If
     End Sub
 
-    Private Sub Frm_StartStop_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub Frm_Timers_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Not Me.Visible Then
 
         Else
