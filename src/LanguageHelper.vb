@@ -16,7 +16,7 @@ Public Class LanguageHelper
             Dim res As ComponentResourceManager = New ComponentResourceManager(frm.GetType())
             ' "$this" is the key designer resources use for the form itself.
             res.ApplyResources(frm, "$this")
-            ApplyResouce(frm, res)
+            ApplyResource(frm, res)
             Return True
         Catch ex As Exception
             Return False
@@ -26,34 +26,34 @@ Public Class LanguageHelper
     '' <summary>
     '' 设置控件语言资源
     '' </summary>
-    Private Shared Sub ApplyResouce(ByVal control As Control, ByVal res As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal control As Control, ByVal res As ComponentResourceManager)
         ' Resources are looked up by each control's Name.
         For Each obj As Control In control.Controls
             res.ApplyResources(obj, obj.Name)
-            ApplyResouce(obj, res)
+            ApplyResource(obj, res)
             ' ToolStrip items are not in Controls, so they are walked separately, including nested
             ' drop-down items.
-            If obj.[GetType]() Is GetType(ToolStrip) Or obj.[GetType]().IsSubclassOf(GetType(ToolStrip)) Then
-                ApplyResouce(CType(obj, ToolStrip), res)
+            If obj.GetType() Is GetType(ToolStrip) Or obj.GetType().IsSubclassOf(GetType(ToolStrip)) Then
+                ApplyResource(CType(obj, ToolStrip), res)
             End If
         Next
     End Sub
 
-    Private Shared Sub ApplyResouce(ByVal toolstrip As ToolStrip, ByVal resources As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal toolstrip As ToolStrip, ByVal resources As ComponentResourceManager)
         If toolstrip.Items.Count > 0 Then
             For Each item As ToolStripItem In toolstrip.Items
-                ApplyResouce(item, resources)
+                ApplyResource(item, resources)
             Next
         End If
     End Sub
 
-    Private Shared Sub ApplyResouce(ByVal item As ToolStripItem, ByVal resources As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal item As ToolStripItem, ByVal resources As ComponentResourceManager)
         resources.ApplyResources(item, item.Name)
-        If item.[GetType]().IsSubclassOf(GetType(ToolStripDropDownItem)) Then
+        If item.GetType().IsSubclassOf(GetType(ToolStripDropDownItem)) Then
             Dim dropitem As ToolStripDropDownItem = DirectCast(item, ToolStripDropDownItem)
             If dropitem.DropDownItems.Count > 0 Then
                 For Each subItem As ToolStripItem In dropitem.DropDownItems
-                    ApplyResouce(subItem, resources)
+                    ApplyResource(subItem, resources)
                 Next
             End If
         End If
