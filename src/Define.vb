@@ -91,7 +91,7 @@ Module Define
     Public MonitorModName As String
     Public ModName As String
 
-    Public RemoteContorlFlag As Integer
+    Public RemoteControlFlag As Integer
     Public Com_Err As Boolean
     Public Com_Hold As Boolean
 

@@ -186,7 +186,7 @@ Module Main_Work
                 Case 9
                     If ComCmd.RemoteControl = 0 Then Exit Sub
                     Call ReadWriteData(0, 6, Addr_RemoteControl, ComCmd.RemoteControl, 0)
-                    RemoteContorlFlag = 1
+                    RemoteControlFlag = 1
                     ComCmd.RemoteControl = 0
                 Case 10
                     ' Font order: step 10 clears flash and sets WriteChars, and step 11 writes the
