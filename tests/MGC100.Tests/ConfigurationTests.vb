@@ -1,5 +1,6 @@
 ''' <summary>
-''' Jobs 1, 2 and 4 to 6, and job 11 that a configuration write carries.
+''' Start, connect, and reading, editing and writing the configuration with the characters that a
+''' write carries.
 ''' </summary>
 <Collection("Windows")>
 Public Class ConfigurationTests

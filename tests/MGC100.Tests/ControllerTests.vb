@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 3, 7, 8, 9 and 10: monitor, calibration, event log, remote control and language.
+''' Monitor, calibration, event log, remote control and language.
 ''' </summary>
 <Collection("Windows")>
 Public Class ControllerTests
